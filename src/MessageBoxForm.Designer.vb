@@ -103,7 +103,7 @@ Partial Class MessageBoxForm
         Me.txtLinkMessage.Name = "txtLinkMessage"
         Me.txtLinkMessage.Size = New System.Drawing.Size(346, 160)
         Me.txtLinkMessage.TabIndex = 0
-        Me.txtLinkMessage.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.txtLinkMessage.TextAlign = System.Drawing.ContentAlignment.TopLeft
         '
         'MessageBoxForm
         '

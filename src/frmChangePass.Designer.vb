@@ -138,6 +138,7 @@ Partial Class frmChangePass
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.CurrentPassGroup)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmChangePass"

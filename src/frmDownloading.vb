@@ -25,8 +25,9 @@ Public Class frmDownloading
         If Not IsNothing(e.Error) Then
             cMsgBox(e.Error.Message, MsgBoxStyle.OkOnly, "", "")
             DownloadKeyError = True
+        Else
+            lblStatus.Text = "New key downloaded and valid for next " & KeyValidFor() & " days"
         End If
-        lblStatus.Text = "New key downloaded and valid for next " & KeyValidFor() & " days"
         tmrUnload.Start()
     End Sub
     Private Sub DownloadProgress(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)

@@ -169,15 +169,6 @@ Partial Class frmSettings
         Me.TransparencyGroup.TabStop = False
         Me.TransparencyGroup.Text = "Transparency"
         '
-        'OpacityUpDown
-        '
-        Me.OpacityUpDown.Location = New System.Drawing.Point(148, 29)
-        Me.OpacityUpDown.Minimum = New Decimal(New Integer() {15, 0, 0, 0})
-        Me.OpacityUpDown.Name = "OpacityUpDown"
-        Me.OpacityUpDown.Size = New System.Drawing.Size(55, 20)
-        Me.OpacityUpDown.TabIndex = 2
-        Me.OpacityUpDown.Value = New Decimal(New Integer() {100, 0, 0, 0})
-        '
         'OpacityTrackBar
         '
         Me.OpacityTrackBar.AutoSize = False
@@ -189,6 +180,15 @@ Partial Class frmSettings
         Me.OpacityTrackBar.TabIndex = 1
         Me.OpacityTrackBar.TickStyle = System.Windows.Forms.TickStyle.TopLeft
         Me.OpacityTrackBar.Value = 100
+        '
+        'OpacityUpDown
+        '
+        Me.OpacityUpDown.Location = New System.Drawing.Point(148, 29)
+        Me.OpacityUpDown.Minimum = New Decimal(New Integer() {15, 0, 0, 0})
+        Me.OpacityUpDown.Name = "OpacityUpDown"
+        Me.OpacityUpDown.Size = New System.Drawing.Size(55, 20)
+        Me.OpacityUpDown.TabIndex = 2
+        Me.OpacityUpDown.Value = New Decimal(New Integer() {100, 0, 0, 0})
         '
         'BottomToolStrip
         '
@@ -287,6 +287,7 @@ Partial Class frmSettings
         Me.Controls.Add(Me.SettingsGroup)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "frmSettings"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

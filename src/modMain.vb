@@ -8,7 +8,6 @@ Module modMain
     Public DownloadKeyError As Boolean
 
     Public Sub Main()
-        Application.EnableVisualStyles()
         LoadProgramSettings()
         RemindKeyExpiry()
         Application.Run(frmMain)

@@ -5,18 +5,14 @@ Public Class ChangePassTests
     Public Sub ChangeIsStoredAndLoadedAtTheNextStart()
         Dim Main As New frmMain
         Main.Show()
-        Dim Reported As String = Nothing
         WhenShown(Of frmChangePass)(Sub(Dialog)
-                                        WhenShown(Of MessageBoxForm)(Sub(Box)
-                                                                         Reported = Box.txtMessage.Text
-                                                                         Box.btnOK.PerformClick()
-                                                                     End Sub)
+                                        AnswerOK()
                                         Dialog.txtPass2.Text = "new"
                                         Dialog.txtPassCheck.Text = "new"
                                         Dialog.TSbtnAccept.PerformClick()
                                     End Sub)
         Main.TSbtnChangePass.PerformClick()
-        Assert.Equal("Master password changed.", Reported)
+        Assert.Equal({"Master password changed."}, Said)
         Assert.Equal("new", MasterPass)
         MasterPass = ""
         LoadProgramSettings()
@@ -27,24 +23,17 @@ Public Class ChangePassTests
     Public Sub MismatchOrWrongPasswordIsRefusedAndTheDialogStaysOpen()
         ChangeMasterPass("", "old")
         MasterPass = "old"
-        Dim Said As New List(Of String)
         Dim Dialog As New frmChangePass
         Dialog.Show()
         Dialog.txtPass1.Text = "old"
         Dialog.txtPass2.Text = "a"
         Dialog.txtPassCheck.Text = "b"
-        WhenShown(Of MessageBoxForm)(Sub(Box)
-                                         Said.Add(Box.txtMessage.Text)
-                                         Box.btnOK.PerformClick()
-                                     End Sub)
+        AnswerOK()
         Dialog.TSbtnAccept.PerformClick()
 
         Dialog.txtPass1.Text = "wrong"
         Dialog.txtPassCheck.Text = "a"
-        WhenShown(Of MessageBoxForm)(Sub(Box)
-                                         Said.Add(Box.txtMessage.Text)
-                                         Box.btnOK.PerformClick()
-                                     End Sub)
+        AnswerOK()
         Dialog.txtPassCheck.Focus()
         Press(Dialog, "Return")
         Assert.Equal({"Password and confirmation password does not match!", "Master password not set or incorrect!"}, Said)

@@ -27,22 +27,14 @@ Public Class DownloadTests
 
     <Fact>
     Public Sub ReminderShowsOnlyWhenItIsOn()
-        Dim Shown As String = Nothing
-        WhenShown(Of MessageBoxForm)(Sub(Box)
-                                         Shown = Box.txtMessage.Text
-                                         Box.btnOK.PerformClick()
-                                     End Sub)
+        AnswerOK()
         RemindKeyExpiry()
-        Assert.Contains("0 days", Shown)
+        Assert.Equal({"Your key is valid for next 0 days."}, Said)
 
-        Shown = Nothing
         XMLSettings.WriteSettings("Program", "RemindKey", False, GetType(Boolean))
-        Using Poll As Timer = WhenShown(Of MessageBoxForm)(Sub(Box)
-                                                               Shown = Box.txtMessage.Text
-                                                               Box.btnOK.PerformClick()
-                                                           End Sub)
+        Using Poll As Timer = AnswerOK()
             RemindKeyExpiry()
         End Using
-        Assert.Null(Shown)
+        Assert.Single(Said)
     End Sub
 End Class

@@ -5,6 +5,7 @@
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable
+    Protected Said As New List(Of String)
 
     Protected Sub New()
         Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
@@ -38,6 +39,16 @@ Public MustInherit Class FormTest
                               End Sub
         Poll.Start()
         Return Poll
+    End Function
+
+    ''' <summary>
+    ''' Clicks the button of the next message box, keeping its text in Said.
+    ''' </summary>
+    Protected Function AnswerOK() As Timer
+        Return WhenShown(Of MessageBoxForm)(Sub(Box)
+                                                Said.Add(Box.txtMessage.Text)
+                                                Box.btnOK.PerformClick()
+                                            End Sub)
     End Function
 
     ''' <summary>

@@ -1,10 +1,10 @@
 Module modMain
     ' The state that every screen shares, loaded from Settings.xml at start.
     Public AOT As Boolean
-    Public OpacityLevel As Double = 1
-    Public SBC As Color = Color.FromArgb(255, 255, 225)
-    Public NSBC As Color = Color.FromArgb(255, 255, 255)
-    Public MasterPass As String = ""
+    Public OpacityLevel As Double
+    Public SBC As Color
+    Public NSBC As Color
+    Public MasterPass As String
     Public DownloadKeyError As Boolean
 
     Public Sub Main()

@@ -71,9 +71,9 @@ Public Class MessageBoxForm
     End Sub
 
     Private Sub Cancel()
-        ClosingForm = True
         'Don't exit if the cancel button is the accept button
         If btnCancel.Visible = False Then Exit Sub
+        ClosingForm = True
         If btnCancel.Text = "Cancel" Then
             result2 = vbCancel
         ElseIf btnCancel.Text = "No" Then
@@ -93,7 +93,7 @@ Public Class MessageBoxForm
             txtLinkMessage.Enabled = True
             txtMessage.Visible = False
         End If
-        Me.Text = My.Application.Info.ProductName
+        If Me.Text = "" Then Me.Text = My.Application.Info.ProductName
     End Sub
 
     Private Sub txtLinkMessage_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles txtLinkMessage.LinkClicked

@@ -28,6 +28,7 @@ Public Class frmDownloading
         Else
             lblStatus.Text = "New key downloaded and valid for next " & KeyValidFor() & " days"
         End If
+        DirectCast(sender, WebClient).Dispose()
         tmrUnload.Start()
     End Sub
     Private Sub DownloadProgress(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs)

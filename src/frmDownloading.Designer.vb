@@ -30,7 +30,7 @@ Partial Class frmDownloading
         Me.tmrUnload = New System.Windows.Forms.Timer(Me.components)
         Me.InfoGroup = New System.Windows.Forms.GroupBox
         Me.DGrid1 = New System.Windows.Forms.DataGridView
-        Me.Desctiption = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.Description = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.Value = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.InfoGroup.SuspendLayout()
         CType(Me.DGrid1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -92,7 +92,7 @@ Partial Class frmDownloading
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DGrid1.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         Me.DGrid1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.DGrid1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Desctiption, Me.Value})
+        Me.DGrid1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Description, Me.Value})
         Me.DGrid1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DGrid1.EnableHeadersVisualStyles = False
         Me.DGrid1.GridColor = System.Drawing.SystemColors.GradientInactiveCaption
@@ -110,12 +110,12 @@ Partial Class frmDownloading
         Me.DGrid1.TabIndex = 4
         Me.DGrid1.TabStop = False
         '
-        'Desctiption
+        'Description
         '
-        Me.Desctiption.FillWeight = 30.0!
-        Me.Desctiption.HeaderText = "Description"
-        Me.Desctiption.Name = "Desctiption"
-        Me.Desctiption.ReadOnly = True
+        Me.Description.FillWeight = 30.0!
+        Me.Description.HeaderText = "Description"
+        Me.Description.Name = "Description"
+        Me.Description.ReadOnly = True
         '
         'Value
         '
@@ -147,6 +147,6 @@ Partial Class frmDownloading
     Friend WithEvents tmrUnload As System.Windows.Forms.Timer
     Friend WithEvents InfoGroup As System.Windows.Forms.GroupBox
     Friend WithEvents DGrid1 As System.Windows.Forms.DataGridView
-    Friend WithEvents Desctiption As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Description As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Value As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -1,6 +1,6 @@
 Option Explicit On
 Public Class MessageBoxForm
-    Dim result2 As MsgBoxResult
+    Dim PressedButton As MsgBoxResult
     Dim LinkClick As String
     Dim ClosingForm As Boolean
     Public WriteOnly Property Prompt() As String
@@ -34,26 +34,26 @@ Public Class MessageBoxForm
 
     Public ReadOnly Property Result() As String
         Get
-            Result = result2
+            Result = PressedButton
         End Get
     End Property
 
-    Private Sub frmcMsgBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MessageBoxForm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.C AndAlso e.Control Then _
             My.Computer.Clipboard.SetText(txtLinkMessage.Text)
         If e.KeyCode = Keys.Escape Then Cancel()
     End Sub
 
-    Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Accept()
     End Sub
 
     Private Sub Accept()
         ClosingForm = True
         If btnOK.Text = "Accept" Then
-            result2 = vbOK
+            PressedButton = vbOK
         ElseIf btnOK.Text = "Yes" Then
-            result2 = vbYes
+            PressedButton = vbYes
         End If
         Me.Close()
     End Sub
@@ -66,7 +66,7 @@ Public Class MessageBoxForm
     'vbIgnore	5	(Ignore button pressed)
     'vbYes	6	(Yes button pressed)
     'vbNo	7	(No button pressed)
-    Private Sub btnCancel_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Cancel()
     End Sub
 
@@ -75,14 +75,14 @@ Public Class MessageBoxForm
         If btnCancel.Visible = False Then Exit Sub
         ClosingForm = True
         If btnCancel.Text = "Cancel" Then
-            result2 = vbCancel
+            PressedButton = vbCancel
         ElseIf btnCancel.Text = "No" Then
-            result2 = vbNo
+            PressedButton = vbNo
         End If
         Me.Close()
     End Sub
 
-    Private Sub frmcMsgBox_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub MessageBoxForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         MyBase.TopMost = AOT
         If LinkClick = "" Then
             txtLinkMessage.Visible = False
@@ -102,7 +102,7 @@ Public Class MessageBoxForm
         End If
     End Sub
 
-    Private Sub frmcMsgBox_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
+    Private Sub MessageBoxForm_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
         If e.KeyCode = Keys.Enter Then Accept()
     End Sub
 End Class

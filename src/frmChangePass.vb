@@ -65,7 +65,7 @@ Public Class frmChangePass
     Private Sub txtControls_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPassCheck.LostFocus, txtPass1.LostFocus, txtPass2.LostFocus
         sender.backcolor = NSBC
     End Sub
-    Private Sub frmPass_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
+    Private Sub frmChangePass_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         If e.KeyChar = Chr(Keys.Escape) Then
             e.Handled = True
             Me.Close()

@@ -92,7 +92,7 @@ Public Class frmSettings
     End Sub
 
     Private Sub btnPickColor1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPickColor1.Click
-        Dim result As DialogResult = New DialogResult
+        Dim result As DialogResult
 
         ' The picker opens on the last saved colour, not on one picked earlier in this session.
         ColorChooser.Color = SBC
@@ -105,7 +105,7 @@ Public Class frmSettings
     End Sub
 
     Private Sub btnPickColor2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPickColor2.Click
-        Dim result As DialogResult = New DialogResult
+        Dim result As DialogResult
         ColorChooser.Color = NSBC
         result = ColorChooser.ShowDialog(Me)
         If result = DialogResult.OK Then

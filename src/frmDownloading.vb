@@ -5,7 +5,7 @@ Imports System.ComponentModel
 Public Class frmDownloading
 
     Public Sub DownloadKey()
-        Dim inet As WebClient
+        Dim inet As WebClient, keyUri As Uri
         DGrid1.Rows.Add("File", "SPKey.xml")
         DGrid1.Rows.Add("URL", "http://www.vendorsite.example/download/app/SPKey.xml")
         DGrid1.Rows.Add("Size", "0")
@@ -17,7 +17,8 @@ Public Class frmDownloading
         AddHandler inet.DownloadFileCompleted, AddressOf CompletedDownload
         AddHandler inet.DownloadProgressChanged, AddressOf DownloadProgress
         inet.CachePolicy = New System.Net.Cache.RequestCachePolicy(Net.Cache.RequestCacheLevel.BypassCache)
-        inet.DownloadFileAsync(New Uri("http://www.vendorsite.example/download/app/SPKey.xml"), "SPKey.xml")
+        keyUri = New Uri("http://www.vendorsite.example/download/app/SPKey.xml")
+        inet.DownloadFileAsync(keyUri, "SPKey.xml")
     End Sub
 
     Sub CompletedDownload(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
